@@ -31,8 +31,13 @@ Friend Class Form1
 	End Sub
 	
 	
-	Private Sub cmdplay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmdplay.Click
+	Private Sub cmdplay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cmdplay.Click, play.Click
+		initialise()
 		getword()
+		length = Len(word)
+		For i = 1 To length
+			Txt1(i).Visible = True
+		Next i
 	End Sub
 	
 	Public Sub getword()
@@ -45,7 +50,7 @@ Friend Class Form1
 	
 	
 	Private Sub cmdGuess_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGuess.Click
-		
+		gotOneRight = False
 		
 		' Mid is 1-based, so letter i of the word goes into box Txt1(i), which is indexed 1 to 10.
 		For i = 1 To length
@@ -55,6 +60,7 @@ Friend Class Form1
 			End If
 		Next 
 		If gotOneRight = False Then
+			Lblwrong.Text = Lblwrong.Text & Txtguess.Text
 		End If
 	End Sub
 	Public Sub initialise()
@@ -76,6 +82,10 @@ Friend Class Form1
 			s = TimeOfDay 'check timer
 			
 		Loop Until Second(System.DateTime.FromOADate(s.ToOADate - t.ToOADate)) > 1
+	End Sub
+	
+	Public Sub help_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles help.Click
+		MsgBox("Click Play game (or File > play) for a word, then type a letter and click guess. Right letters fill the boxes; wrong ones show in the red box.", MsgBoxStyle.Information, "hangman help")
 	End Sub
 	
 	Public Sub quit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles quit.Click
